@@ -29,10 +29,10 @@ Public Class Galnezo
 
     Public Property Link_YaziRengi() As System.Drawing.Color
         Get
-            Return Link.ForeColor
+            Return Link.LinkColor
         End Get
         Set(ByVal value As System.Drawing.Color)
-            Link.ForeColor = value
+            Link.LinkColor = value
             ' Refresh repaints at once instead of waiting for the next paint.
             Link.Refresh()
         End Set
