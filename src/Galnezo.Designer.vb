@@ -44,6 +44,7 @@ Partial Class Galnezo
         Me.PerformLayout()
 
     End Sub
+
     Friend WithEvents Link As System.Windows.Forms.LinkLabel
     Friend WithEvents controlTimer As System.Windows.Forms.Timer
     Friend WithEvents Url As System.Windows.Forms.Label
