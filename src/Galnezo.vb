@@ -60,7 +60,6 @@ Public Class Galnezo
     ''' </summary>
     Public Sub StopTimer()
         Me.controlTimer.Stop()
-        Me.controlTimer.Dispose()
     End Sub
 
     Private controlTime As DateTime
@@ -71,6 +70,7 @@ Public Class Galnezo
     End Sub
 
     Private Sub controlTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles controlTimer.Tick
+        Me.controlTime = Me.controlTime.AddMilliseconds(Me.controlTimer.Interval)
         Me.controlTimer.Enabled = True
         Me.Refresh()
     End Sub

@@ -1,5 +1,4 @@
-' Stand-in, off Windows only, for the Windows shell's opening of an address, which Mono lacks here:
-' hands the text unchanged, quoted, to xdg-open.
+' Stand-in, off Windows, for the Windows shell's opening of an address: hands it to xdg-open.
 Friend Class Process
 
     Public Shared Sub Start(ByVal fileName As String)

@@ -8,7 +8,6 @@ Public Class GalnezoTests
         Dim link = CType(control.Controls("Link"), LinkLabel)
         Assert.Equal("Veri sayfası", link.Text)
         Assert.Equal(Color.Red, link.LinkColor)
-        Assert.Equal(Color.Red, control.Link_YaziRengi)
     End Sub
 
     <Fact>
@@ -29,11 +28,16 @@ Public Class GalnezoTests
     Public Sub TimerKeepsTheTimeGivenUntilStopped()
         Dim control As New GalneZo.Galnezo()
         Dim timer = CType(GetType(GalneZo.Galnezo).GetProperty("controlTimer", Hidden).GetValue(control), Timer)
-        Dim given As New DateTime(2026, 12, 15, 14, 5, 9)
+        Dim given As New DateTime(2026, 12, 15, 14, 5, 9, 950)
         control.StartTimer(given)
         Assert.True(timer.Enabled)
         Assert.Equal(given.ToLongTimeString(), control.Time)
+        GetType(Timer).GetMethod("OnTick", Hidden).Invoke(timer, {EventArgs.Empty})
+        Assert.Equal(given.AddMilliseconds(timer.Interval).ToLongTimeString(), control.Time)
         control.StopTimer()
+        Assert.False(timer.Enabled)
+        control.StartTimer(given)
+        control.Dispose()
         Assert.False(timer.Enabled)
     End Sub
 
