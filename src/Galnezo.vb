@@ -12,8 +12,8 @@ Public Class Galnezo
             ' The address is kept only as the Url label's text, which the click handler reads.
             Return Url.Text
         End Get
-        Set(ByVal dateValue As String)
-            Url.Text = CType(dateValue, String)
+        Set(ByVal value As String)
+            Url.Text = value
         End Set
     End Property
 
@@ -21,8 +21,8 @@ Public Class Galnezo
         Get
             Return Link.Text
         End Get
-        Set(ByVal dateValue As String)
-            Link.Text = CType(dateValue, String)
+        Set(ByVal value As String)
+            Link.Text = value
         End Set
     End Property
 
